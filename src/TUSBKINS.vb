@@ -1,3 +1,4 @@
+Namespace Global.TUSBKINSDNET
 Module TUSBKINS
     ' 関数宣言
     Public Declare Function TUSBKINS_Write Lib "TUSBKINS.DLL" (ByVal Id As Short, ByVal Data As Integer) As Short
@@ -43,3 +44,4 @@ Module TUSBKINS
         MsgBox(msg)
     End Function
 End Module
+End Namespace
