@@ -97,6 +97,13 @@ Public Class DevForm
         ' Only the input word is used here, so OUTStatus keeps the value tracked by SetId and the
         ' check boxes.
         ErrCode = TUSBKINS_Read(DevId, Data, Nothing)
+        ' On a failed read the labels keep their last values; Timer1 waits while the box is open.
+        If ErrCode Then
+            Timer1.Enabled = False
+            TUSBKINS_ErrorDisp(ErrCode)
+            Timer1.Enabled = True
+            Exit Sub
+        End If
         Mask = 1
         For I = 0 To 15
             If (Data And Mask) Then

@@ -75,6 +75,11 @@ Public Class JobTests
         Assert.Equal("Off", Form.INST7.Text)
         Pump(300)
         Assert.Equal("On", Form.INST7.Text)
+        ' A failed read shows its error and keeps the last inputs.
+        TUSBKINS_Unload()
+        Dim IoCheck = GetType(DevForm).GetMethod("IoCheck", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Assert.Equal("ドライバが初期化されていません", BoxText(Sub() IoCheck.Invoke(Form, Nothing)))
+        Assert.Equal("On", Form.INST7.Text)
         Form.Close()
     End Sub
 
