@@ -82,7 +82,7 @@ Public Class DevForm
 
     End Sub
 
-    Private Sub KDIOForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DevForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The array position is the bit number, and it matches the index that each CheckedChanged
         ' handler passes.
         Me.OUTB = New CheckBox() {OUTB0, OUTB1, OUTB2, OUTB3, OUTB4, OUTB5, OUTB6, OUTB7, OUTB8, OUTB9, OUTB10, OUTB11, OUTB12, OUTB13, OUTB14, OUTB15}
